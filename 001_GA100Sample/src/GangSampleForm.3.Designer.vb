@@ -1,0 +1,1337 @@
+Partial Class GangSampleForm
+    Inherits System.Windows.Forms.Form
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart4()
+        '
+        'PortLabel31
+        '
+        Me.PortLabel31.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'UseCheckBox31
+        '
+        Me.UseCheckBox31.AutoSize = True
+        Me.UseCheckBox31.CheckAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.UseCheckBox31.Location = New System.Drawing.Point(85, 250)
+        Me.UseCheckBox31.Margin = New System.Windows.Forms.Padding(1, 2, 1, 2)
+        Me.UseCheckBox31.Name = "UseCheckBox31"
+        Me.UseCheckBox31.Size = New System.Drawing.Size(15, 14)
+        Me.UseCheckBox31.TabIndex = 95
+        Me.UseCheckBox31.UseVisualStyleBackColor = True
+        '
+        'PageNumericUpDown31
+        '
+        Me.PageNumericUpDown31.Location = New System.Drawing.Point(115, 248)
+        Me.PageNumericUpDown31.Margin = New System.Windows.Forms.Padding(1, 2, 1, 2)
+        Me.PageNumericUpDown31.Maximum = New Decimal(New Integer() {20, 0, 0, 0})
+        Me.PageNumericUpDown31.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.PageNumericUpDown31.Name = "PageNumericUpDown31"
+        Me.PageNumericUpDown31.Size = New System.Drawing.Size(32, 19)
+        Me.PageNumericUpDown31.TabIndex = 96
+        Me.PageNumericUpDown31.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.PageNumericUpDown31.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        '
+        'BusyLabel24
+        '
+        Me.BusyLabel24.AutoSize = True
+        Me.BusyLabel24.ForeColor = System.Drawing.Color.White
+        Me.BusyLabel24.Location = New System.Drawing.Point(325, 222)
+        Me.BusyLabel24.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.BusyLabel24.Name = "BusyLabel24"
+        Me.BusyLabel24.Size = New System.Drawing.Size(17, 12)
+        Me.BusyLabel24.TabIndex = 89
+        Me.BusyLabel24.Text = "●"
+        Me.BusyLabel24.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'NGLabel24
+        '
+        Me.NGLabel24.AutoSize = True
+        Me.NGLabel24.ForeColor = System.Drawing.Color.White
+        Me.NGLabel24.Location = New System.Drawing.Point(348, 222)
+        Me.NGLabel24.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.NGLabel24.Name = "NGLabel24"
+        Me.NGLabel24.Size = New System.Drawing.Size(17, 12)
+        Me.NGLabel24.TabIndex = 90
+        Me.NGLabel24.Text = "●"
+        Me.NGLabel24.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'OKLabel24
+        '
+        Me.OKLabel24.AutoSize = True
+        Me.OKLabel24.ForeColor = System.Drawing.Color.White
+        Me.OKLabel24.Location = New System.Drawing.Point(372, 222)
+        Me.OKLabel24.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.OKLabel24.Name = "OKLabel24"
+        Me.OKLabel24.Size = New System.Drawing.Size(17, 12)
+        Me.OKLabel24.TabIndex = 91
+        Me.OKLabel24.Text = "●"
+        Me.OKLabel24.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'ErrLabel24
+        '
+        Me.ErrLabel24.AutoSize = True
+        Me.ErrLabel24.ForeColor = System.Drawing.Color.White
+        Me.ErrLabel24.Location = New System.Drawing.Point(395, 222)
+        Me.ErrLabel24.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.ErrLabel24.Name = "ErrLabel24"
+        Me.ErrLabel24.Size = New System.Drawing.Size(17, 12)
+        Me.ErrLabel24.TabIndex = 92
+        Me.ErrLabel24.Text = "●"
+        Me.ErrLabel24.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'RxTextBox24
+        '
+        Me.RxTextBox24.Location = New System.Drawing.Point(224, 220)
+        Me.RxTextBox24.Margin = New System.Windows.Forms.Padding(1, 2, 1, 2)
+        Me.RxTextBox24.Name = "RxTextBox24"
+        Me.RxTextBox24.ReadOnly = True
+        Me.RxTextBox24.Size = New System.Drawing.Size(92, 19)
+        Me.RxTextBox24.TabIndex = 88
+        '
+        'TxTextBox24
+        '
+        Me.TxTextBox24.Location = New System.Drawing.Point(152, 220)
+        Me.TxTextBox24.Margin = New System.Windows.Forms.Padding(1, 2, 1, 2)
+        Me.TxTextBox24.Name = "TxTextBox24"
+        Me.TxTextBox24.Size = New System.Drawing.Size(69, 19)
+        Me.TxTextBox24.TabIndex = 87
+        '
+        'BoxLabel24
+        '
+        Me.BoxLabel24.AutoSize = True
+        Me.BoxLabel24.Location = New System.Drawing.Point(21, 222)
+        Me.BoxLabel24.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.BoxLabel24.Name = "BoxLabel24"
+        Me.BoxLabel24.Size = New System.Drawing.Size(11, 12)
+        Me.BoxLabel24.TabIndex = 83
+        Me.BoxLabel24.Text = "1"
+        Me.BoxLabel24.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'PortLabel24
+        '
+        Me.PortLabel24.AutoSize = True
+        Me.PortLabel24.Location = New System.Drawing.Point(53, 222)
+        Me.PortLabel24.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.PortLabel24.Name = "PortLabel24"
+        Me.PortLabel24.Size = New System.Drawing.Size(11, 12)
+        Me.PortLabel24.TabIndex = 84
+        Me.PortLabel24.Text = "8"
+        Me.PortLabel24.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'UseCheckBox24
+        '
+        Me.UseCheckBox24.AutoSize = True
+        Me.UseCheckBox24.CheckAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.UseCheckBox24.Location = New System.Drawing.Point(85, 222)
+        Me.UseCheckBox24.Margin = New System.Windows.Forms.Padding(1, 2, 1, 2)
+        Me.UseCheckBox24.Name = "UseCheckBox24"
+        Me.UseCheckBox24.Size = New System.Drawing.Size(15, 14)
+        Me.UseCheckBox24.TabIndex = 85
+        Me.UseCheckBox24.UseVisualStyleBackColor = True
+        '
+        'PageNumericUpDown24
+        '
+        Me.PageNumericUpDown24.Location = New System.Drawing.Point(115, 220)
+        Me.PageNumericUpDown24.Margin = New System.Windows.Forms.Padding(1, 2, 1, 2)
+        Me.PageNumericUpDown24.Maximum = New Decimal(New Integer() {20, 0, 0, 0})
+        Me.PageNumericUpDown24.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.PageNumericUpDown24.Name = "PageNumericUpDown24"
+        Me.PageNumericUpDown24.Size = New System.Drawing.Size(32, 19)
+        Me.PageNumericUpDown24.TabIndex = 86
+        Me.PageNumericUpDown24.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.PageNumericUpDown24.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        '
+        'BusyLabel23
+        '
+        Me.BusyLabel23.AutoSize = True
+        Me.BusyLabel23.ForeColor = System.Drawing.Color.White
+        Me.BusyLabel23.Location = New System.Drawing.Point(325, 199)
+        Me.BusyLabel23.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.BusyLabel23.Name = "BusyLabel23"
+        Me.BusyLabel23.Size = New System.Drawing.Size(17, 12)
+        Me.BusyLabel23.TabIndex = 79
+        Me.BusyLabel23.Text = "●"
+        Me.BusyLabel23.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'NGLabel23
+        '
+        Me.NGLabel23.AutoSize = True
+        Me.NGLabel23.ForeColor = System.Drawing.Color.White
+        Me.NGLabel23.Location = New System.Drawing.Point(348, 199)
+        Me.NGLabel23.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.NGLabel23.Name = "NGLabel23"
+        Me.NGLabel23.Size = New System.Drawing.Size(17, 12)
+        Me.NGLabel23.TabIndex = 80
+        Me.NGLabel23.Text = "●"
+        Me.NGLabel23.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'OKLabel23
+        '
+        Me.OKLabel23.AutoSize = True
+        Me.OKLabel23.ForeColor = System.Drawing.Color.White
+        Me.OKLabel23.Location = New System.Drawing.Point(372, 199)
+        Me.OKLabel23.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.OKLabel23.Name = "OKLabel23"
+        Me.OKLabel23.Size = New System.Drawing.Size(17, 12)
+        Me.OKLabel23.TabIndex = 81
+        Me.OKLabel23.Text = "●"
+        Me.OKLabel23.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'ErrLabel23
+        '
+        Me.ErrLabel23.AutoSize = True
+        Me.ErrLabel23.ForeColor = System.Drawing.Color.White
+        Me.ErrLabel23.Location = New System.Drawing.Point(395, 199)
+        Me.ErrLabel23.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.ErrLabel23.Name = "ErrLabel23"
+        Me.ErrLabel23.Size = New System.Drawing.Size(17, 12)
+        Me.ErrLabel23.TabIndex = 82
+        Me.ErrLabel23.Text = "●"
+        Me.ErrLabel23.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'RxTextBox23
+        '
+        Me.RxTextBox23.Location = New System.Drawing.Point(224, 198)
+        Me.RxTextBox23.Margin = New System.Windows.Forms.Padding(1, 2, 1, 2)
+        Me.RxTextBox23.Name = "RxTextBox23"
+        Me.RxTextBox23.ReadOnly = True
+        Me.RxTextBox23.Size = New System.Drawing.Size(92, 19)
+        Me.RxTextBox23.TabIndex = 78
+        '
+        'TxTextBox23
+        '
+        Me.TxTextBox23.Location = New System.Drawing.Point(152, 198)
+        Me.TxTextBox23.Margin = New System.Windows.Forms.Padding(1, 2, 1, 2)
+        Me.TxTextBox23.Name = "TxTextBox23"
+        Me.TxTextBox23.Size = New System.Drawing.Size(69, 19)
+        Me.TxTextBox23.TabIndex = 77
+        '
+        'BoxLabel23
+        '
+        Me.BoxLabel23.AutoSize = True
+        Me.BoxLabel23.Location = New System.Drawing.Point(21, 200)
+        Me.BoxLabel23.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.BoxLabel23.Name = "BoxLabel23"
+        Me.BoxLabel23.Size = New System.Drawing.Size(11, 12)
+        Me.BoxLabel23.TabIndex = 73
+        Me.BoxLabel23.Text = "1"
+        Me.BoxLabel23.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'PortLabel23
+        '
+        Me.PortLabel23.AutoSize = True
+        Me.PortLabel23.Location = New System.Drawing.Point(53, 200)
+        Me.PortLabel23.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.PortLabel23.Name = "PortLabel23"
+        Me.PortLabel23.Size = New System.Drawing.Size(11, 12)
+        Me.PortLabel23.TabIndex = 74
+        Me.PortLabel23.Text = "7"
+        Me.PortLabel23.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'UseCheckBox23
+        '
+        Me.UseCheckBox23.AutoSize = True
+        Me.UseCheckBox23.CheckAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.UseCheckBox23.Location = New System.Drawing.Point(85, 200)
+        Me.UseCheckBox23.Margin = New System.Windows.Forms.Padding(1, 2, 1, 2)
+        Me.UseCheckBox23.Name = "UseCheckBox23"
+        Me.UseCheckBox23.Size = New System.Drawing.Size(15, 14)
+        Me.UseCheckBox23.TabIndex = 75
+        Me.UseCheckBox23.UseVisualStyleBackColor = True
+        '
+        'PageNumericUpDown23
+        '
+        Me.PageNumericUpDown23.Location = New System.Drawing.Point(115, 198)
+        Me.PageNumericUpDown23.Margin = New System.Windows.Forms.Padding(1, 2, 1, 2)
+        Me.PageNumericUpDown23.Maximum = New Decimal(New Integer() {20, 0, 0, 0})
+        Me.PageNumericUpDown23.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.PageNumericUpDown23.Name = "PageNumericUpDown23"
+        Me.PageNumericUpDown23.Size = New System.Drawing.Size(32, 19)
+        Me.PageNumericUpDown23.TabIndex = 76
+        Me.PageNumericUpDown23.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.PageNumericUpDown23.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        '
+        'BusyLabel22
+        '
+        Me.BusyLabel22.AutoSize = True
+        Me.BusyLabel22.ForeColor = System.Drawing.Color.White
+        Me.BusyLabel22.Location = New System.Drawing.Point(325, 176)
+        Me.BusyLabel22.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.BusyLabel22.Name = "BusyLabel22"
+        Me.BusyLabel22.Size = New System.Drawing.Size(17, 12)
+        Me.BusyLabel22.TabIndex = 69
+        Me.BusyLabel22.Text = "●"
+        Me.BusyLabel22.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'NGLabel22
+        '
+        Me.NGLabel22.AutoSize = True
+        Me.NGLabel22.ForeColor = System.Drawing.Color.White
+        Me.NGLabel22.Location = New System.Drawing.Point(348, 176)
+        Me.NGLabel22.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.NGLabel22.Name = "NGLabel22"
+        Me.NGLabel22.Size = New System.Drawing.Size(17, 12)
+        Me.NGLabel22.TabIndex = 70
+        Me.NGLabel22.Text = "●"
+        Me.NGLabel22.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'OKLabel22
+        '
+        Me.OKLabel22.AutoSize = True
+        Me.OKLabel22.ForeColor = System.Drawing.Color.White
+        Me.OKLabel22.Location = New System.Drawing.Point(372, 176)
+        Me.OKLabel22.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.OKLabel22.Name = "OKLabel22"
+        Me.OKLabel22.Size = New System.Drawing.Size(17, 12)
+        Me.OKLabel22.TabIndex = 71
+        Me.OKLabel22.Text = "●"
+        Me.OKLabel22.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'ErrLabel22
+        '
+        Me.ErrLabel22.AutoSize = True
+        Me.ErrLabel22.ForeColor = System.Drawing.Color.White
+        Me.ErrLabel22.Location = New System.Drawing.Point(395, 176)
+        Me.ErrLabel22.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.ErrLabel22.Name = "ErrLabel22"
+        Me.ErrLabel22.Size = New System.Drawing.Size(17, 12)
+        Me.ErrLabel22.TabIndex = 72
+        Me.ErrLabel22.Text = "●"
+        Me.ErrLabel22.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'RxTextBox22
+        '
+        Me.RxTextBox22.Location = New System.Drawing.Point(224, 175)
+        Me.RxTextBox22.Margin = New System.Windows.Forms.Padding(1, 2, 1, 2)
+        Me.RxTextBox22.Name = "RxTextBox22"
+        Me.RxTextBox22.ReadOnly = True
+        Me.RxTextBox22.Size = New System.Drawing.Size(92, 19)
+        Me.RxTextBox22.TabIndex = 68
+        '
+        'TxTextBox22
+        '
+        Me.TxTextBox22.Location = New System.Drawing.Point(152, 175)
+        Me.TxTextBox22.Margin = New System.Windows.Forms.Padding(1, 2, 1, 2)
+        Me.TxTextBox22.Name = "TxTextBox22"
+        Me.TxTextBox22.Size = New System.Drawing.Size(69, 19)
+        Me.TxTextBox22.TabIndex = 67
+        '
+        'BoxLabel22
+        '
+        Me.BoxLabel22.AutoSize = True
+        Me.BoxLabel22.Location = New System.Drawing.Point(21, 178)
+        Me.BoxLabel22.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.BoxLabel22.Name = "BoxLabel22"
+        Me.BoxLabel22.Size = New System.Drawing.Size(11, 12)
+        Me.BoxLabel22.TabIndex = 63
+        Me.BoxLabel22.Text = "1"
+        Me.BoxLabel22.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'PortLabel22
+        '
+        Me.PortLabel22.AutoSize = True
+        Me.PortLabel22.Location = New System.Drawing.Point(53, 178)
+        Me.PortLabel22.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.PortLabel22.Name = "PortLabel22"
+        Me.PortLabel22.Size = New System.Drawing.Size(11, 12)
+        Me.PortLabel22.TabIndex = 64
+        Me.PortLabel22.Text = "6"
+        Me.PortLabel22.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'UseCheckBox22
+        '
+        Me.UseCheckBox22.AutoSize = True
+        Me.UseCheckBox22.CheckAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.UseCheckBox22.Location = New System.Drawing.Point(85, 178)
+        Me.UseCheckBox22.Margin = New System.Windows.Forms.Padding(1, 2, 1, 2)
+        Me.UseCheckBox22.Name = "UseCheckBox22"
+        Me.UseCheckBox22.Size = New System.Drawing.Size(15, 14)
+        Me.UseCheckBox22.TabIndex = 65
+        Me.UseCheckBox22.UseVisualStyleBackColor = True
+        '
+        'PageNumericUpDown22
+        '
+        Me.PageNumericUpDown22.Location = New System.Drawing.Point(115, 176)
+        Me.PageNumericUpDown22.Margin = New System.Windows.Forms.Padding(1, 2, 1, 2)
+        Me.PageNumericUpDown22.Maximum = New Decimal(New Integer() {20, 0, 0, 0})
+        Me.PageNumericUpDown22.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.PageNumericUpDown22.Name = "PageNumericUpDown22"
+        Me.PageNumericUpDown22.Size = New System.Drawing.Size(32, 19)
+        Me.PageNumericUpDown22.TabIndex = 66
+        Me.PageNumericUpDown22.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.PageNumericUpDown22.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        '
+        'BusyLabel21
+        '
+        Me.BusyLabel21.AutoSize = True
+        Me.BusyLabel21.ForeColor = System.Drawing.Color.White
+        Me.BusyLabel21.Location = New System.Drawing.Point(325, 154)
+        Me.BusyLabel21.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.BusyLabel21.Name = "BusyLabel21"
+        Me.BusyLabel21.Size = New System.Drawing.Size(17, 12)
+        Me.BusyLabel21.TabIndex = 59
+        Me.BusyLabel21.Text = "●"
+        Me.BusyLabel21.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'NGLabel21
+        '
+        Me.NGLabel21.AutoSize = True
+        Me.NGLabel21.ForeColor = System.Drawing.Color.White
+        Me.NGLabel21.Location = New System.Drawing.Point(348, 154)
+        Me.NGLabel21.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.NGLabel21.Name = "NGLabel21"
+        Me.NGLabel21.Size = New System.Drawing.Size(17, 12)
+        Me.NGLabel21.TabIndex = 60
+        Me.NGLabel21.Text = "●"
+        Me.NGLabel21.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'OKLabel21
+        '
+        Me.OKLabel21.AutoSize = True
+        Me.OKLabel21.ForeColor = System.Drawing.Color.White
+        Me.OKLabel21.Location = New System.Drawing.Point(372, 154)
+        Me.OKLabel21.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.OKLabel21.Name = "OKLabel21"
+        Me.OKLabel21.Size = New System.Drawing.Size(17, 12)
+        Me.OKLabel21.TabIndex = 61
+        Me.OKLabel21.Text = "●"
+        Me.OKLabel21.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'ErrLabel21
+        '
+        Me.ErrLabel21.AutoSize = True
+        Me.ErrLabel21.ForeColor = System.Drawing.Color.White
+        Me.ErrLabel21.Location = New System.Drawing.Point(395, 154)
+        Me.ErrLabel21.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.ErrLabel21.Name = "ErrLabel21"
+        Me.ErrLabel21.Size = New System.Drawing.Size(17, 12)
+        Me.ErrLabel21.TabIndex = 62
+        Me.ErrLabel21.Text = "●"
+        Me.ErrLabel21.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'RxTextBox21
+        '
+        Me.RxTextBox21.Location = New System.Drawing.Point(224, 152)
+        Me.RxTextBox21.Margin = New System.Windows.Forms.Padding(1, 2, 1, 2)
+        Me.RxTextBox21.Name = "RxTextBox21"
+        Me.RxTextBox21.ReadOnly = True
+        Me.RxTextBox21.Size = New System.Drawing.Size(92, 19)
+        Me.RxTextBox21.TabIndex = 58
+        '
+        'TxTextBox21
+        '
+        Me.TxTextBox21.Location = New System.Drawing.Point(152, 152)
+        Me.TxTextBox21.Margin = New System.Windows.Forms.Padding(1, 2, 1, 2)
+        Me.TxTextBox21.Name = "TxTextBox21"
+        Me.TxTextBox21.Size = New System.Drawing.Size(69, 19)
+        Me.TxTextBox21.TabIndex = 57
+        '
+        'BoxLabel21
+        '
+        Me.BoxLabel21.AutoSize = True
+        Me.BoxLabel21.Location = New System.Drawing.Point(21, 155)
+        Me.BoxLabel21.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.BoxLabel21.Name = "BoxLabel21"
+        Me.BoxLabel21.Size = New System.Drawing.Size(11, 12)
+        Me.BoxLabel21.TabIndex = 53
+        Me.BoxLabel21.Text = "1"
+        Me.BoxLabel21.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'PortLabel21
+        '
+        Me.PortLabel21.AutoSize = True
+        Me.PortLabel21.Location = New System.Drawing.Point(53, 155)
+        Me.PortLabel21.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.PortLabel21.Name = "PortLabel21"
+        Me.PortLabel21.Size = New System.Drawing.Size(11, 12)
+        Me.PortLabel21.TabIndex = 54
+        Me.PortLabel21.Text = "5"
+        Me.PortLabel21.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'UseCheckBox21
+        '
+        Me.UseCheckBox21.AutoSize = True
+        Me.UseCheckBox21.CheckAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.UseCheckBox21.Location = New System.Drawing.Point(85, 155)
+        Me.UseCheckBox21.Margin = New System.Windows.Forms.Padding(1, 2, 1, 2)
+        Me.UseCheckBox21.Name = "UseCheckBox21"
+        Me.UseCheckBox21.Size = New System.Drawing.Size(15, 14)
+        Me.UseCheckBox21.TabIndex = 55
+        Me.UseCheckBox21.UseVisualStyleBackColor = True
+        '
+        'PageNumericUpDown21
+        '
+        Me.PageNumericUpDown21.Location = New System.Drawing.Point(115, 153)
+        Me.PageNumericUpDown21.Margin = New System.Windows.Forms.Padding(1, 2, 1, 2)
+        Me.PageNumericUpDown21.Maximum = New Decimal(New Integer() {20, 0, 0, 0})
+        Me.PageNumericUpDown21.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.PageNumericUpDown21.Name = "PageNumericUpDown21"
+        Me.PageNumericUpDown21.Size = New System.Drawing.Size(32, 19)
+        Me.PageNumericUpDown21.TabIndex = 56
+        Me.PageNumericUpDown21.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.PageNumericUpDown21.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        '
+        'BoxLabelALL
+        '
+        Me.BoxLabelALL.AutoSize = True
+        Me.BoxLabelALL.Location = New System.Drawing.Point(15, 36)
+        Me.BoxLabelALL.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.BoxLabelALL.Name = "BoxLabelALL"
+        Me.BoxLabelALL.Size = New System.Drawing.Size(28, 12)
+        Me.BoxLabelALL.TabIndex = 10
+        Me.BoxLabelALL.Text = "Bulk"
+        Me.BoxLabelALL.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'UseCheckBoxAll
+        '
+        Me.UseCheckBoxAll.AutoSize = True
+        Me.UseCheckBoxAll.CheckAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.UseCheckBoxAll.Enabled = False
+        Me.UseCheckBoxAll.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.UseCheckBoxAll.Location = New System.Drawing.Point(85, 36)
+        Me.UseCheckBoxAll.Margin = New System.Windows.Forms.Padding(1, 2, 1, 2)
+        Me.UseCheckBoxAll.Name = "UseCheckBoxAll"
+        Me.UseCheckBoxAll.Size = New System.Drawing.Size(15, 14)
+        Me.UseCheckBoxAll.TabIndex = 11
+        Me.UseCheckBoxAll.UseVisualStyleBackColor = True
+        '
+        'PageNumericUpDownAll
+        '
+        Me.PageNumericUpDownAll.Enabled = False
+        Me.PageNumericUpDownAll.Location = New System.Drawing.Point(115, 34)
+        Me.PageNumericUpDownAll.Margin = New System.Windows.Forms.Padding(1, 2, 1, 2)
+        Me.PageNumericUpDownAll.Maximum = New Decimal(New Integer() {20, 0, 0, 0})
+        Me.PageNumericUpDownAll.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.PageNumericUpDownAll.Name = "PageNumericUpDownAll"
+        Me.PageNumericUpDownAll.Size = New System.Drawing.Size(32, 19)
+        Me.PageNumericUpDownAll.TabIndex = 12
+        Me.PageNumericUpDownAll.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.PageNumericUpDownAll.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        '
+        'BusyLabel14
+        '
+        Me.BusyLabel14.AutoSize = True
+        Me.BusyLabel14.ForeColor = System.Drawing.Color.White
+        Me.BusyLabel14.Location = New System.Drawing.Point(325, 126)
+        Me.BusyLabel14.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.BusyLabel14.Name = "BusyLabel14"
+        Me.BusyLabel14.Size = New System.Drawing.Size(17, 12)
+        Me.BusyLabel14.TabIndex = 49
+        Me.BusyLabel14.Text = "●"
+        Me.BusyLabel14.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'NGLabel14
+        '
+        Me.NGLabel14.AutoSize = True
+        Me.NGLabel14.ForeColor = System.Drawing.Color.White
+        Me.NGLabel14.Location = New System.Drawing.Point(348, 126)
+        Me.NGLabel14.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.NGLabel14.Name = "NGLabel14"
+        Me.NGLabel14.Size = New System.Drawing.Size(17, 12)
+        Me.NGLabel14.TabIndex = 50
+        Me.NGLabel14.Text = "●"
+        Me.NGLabel14.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'OKLabel14
+        '
+        Me.OKLabel14.AutoSize = True
+        Me.OKLabel14.ForeColor = System.Drawing.Color.White
+        Me.OKLabel14.Location = New System.Drawing.Point(372, 126)
+        Me.OKLabel14.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.OKLabel14.Name = "OKLabel14"
+        Me.OKLabel14.Size = New System.Drawing.Size(17, 12)
+        Me.OKLabel14.TabIndex = 51
+        Me.OKLabel14.Text = "●"
+        Me.OKLabel14.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'ErrLabel14
+        '
+        Me.ErrLabel14.AutoSize = True
+        Me.ErrLabel14.ForeColor = System.Drawing.Color.White
+        Me.ErrLabel14.Location = New System.Drawing.Point(395, 126)
+        Me.ErrLabel14.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.ErrLabel14.Name = "ErrLabel14"
+        Me.ErrLabel14.Size = New System.Drawing.Size(17, 12)
+        Me.ErrLabel14.TabIndex = 52
+        Me.ErrLabel14.Text = "●"
+        Me.ErrLabel14.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'RxTextBox14
+        '
+        Me.RxTextBox14.Location = New System.Drawing.Point(224, 125)
+        Me.RxTextBox14.Margin = New System.Windows.Forms.Padding(1, 2, 1, 2)
+        Me.RxTextBox14.Name = "RxTextBox14"
+        Me.RxTextBox14.ReadOnly = True
+        Me.RxTextBox14.Size = New System.Drawing.Size(92, 19)
+        Me.RxTextBox14.TabIndex = 48
+        '
+        'TxTextBox14
+        '
+        Me.TxTextBox14.Location = New System.Drawing.Point(152, 125)
+        Me.TxTextBox14.Margin = New System.Windows.Forms.Padding(1, 2, 1, 2)
+        Me.TxTextBox14.Name = "TxTextBox14"
+        Me.TxTextBox14.Size = New System.Drawing.Size(69, 19)
+        Me.TxTextBox14.TabIndex = 47
+        '
+        'BoxLabel14
+        '
+        Me.BoxLabel14.AutoSize = True
+        Me.BoxLabel14.Location = New System.Drawing.Point(21, 128)
+        Me.BoxLabel14.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.BoxLabel14.Name = "BoxLabel14"
+        Me.BoxLabel14.Size = New System.Drawing.Size(11, 12)
+        Me.BoxLabel14.TabIndex = 43
+        Me.BoxLabel14.Text = "1"
+        Me.BoxLabel14.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'PortLabel14
+        '
+        Me.PortLabel14.AutoSize = True
+        Me.PortLabel14.Location = New System.Drawing.Point(53, 128)
+        Me.PortLabel14.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.PortLabel14.Name = "PortLabel14"
+        Me.PortLabel14.Size = New System.Drawing.Size(11, 12)
+        Me.PortLabel14.TabIndex = 44
+        Me.PortLabel14.Text = "4"
+        Me.PortLabel14.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'UseCheckBox14
+        '
+        Me.UseCheckBox14.AutoSize = True
+        Me.UseCheckBox14.CheckAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.UseCheckBox14.Location = New System.Drawing.Point(85, 128)
+        Me.UseCheckBox14.Margin = New System.Windows.Forms.Padding(1, 2, 1, 2)
+        Me.UseCheckBox14.Name = "UseCheckBox14"
+        Me.UseCheckBox14.Size = New System.Drawing.Size(15, 14)
+        Me.UseCheckBox14.TabIndex = 45
+        Me.UseCheckBox14.UseVisualStyleBackColor = True
+        '
+        'PageNumericUpDown14
+        '
+        Me.PageNumericUpDown14.Location = New System.Drawing.Point(115, 126)
+        Me.PageNumericUpDown14.Margin = New System.Windows.Forms.Padding(1, 2, 1, 2)
+        Me.PageNumericUpDown14.Maximum = New Decimal(New Integer() {20, 0, 0, 0})
+        Me.PageNumericUpDown14.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.PageNumericUpDown14.Name = "PageNumericUpDown14"
+        Me.PageNumericUpDown14.Size = New System.Drawing.Size(32, 19)
+        Me.PageNumericUpDown14.TabIndex = 46
+        Me.PageNumericUpDown14.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.PageNumericUpDown14.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        '
+        'BusyLabel13
+        '
+        Me.BusyLabel13.AutoSize = True
+        Me.BusyLabel13.ForeColor = System.Drawing.Color.White
+        Me.BusyLabel13.Location = New System.Drawing.Point(325, 104)
+        Me.BusyLabel13.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.BusyLabel13.Name = "BusyLabel13"
+        Me.BusyLabel13.Size = New System.Drawing.Size(17, 12)
+        Me.BusyLabel13.TabIndex = 39
+        Me.BusyLabel13.Text = "●"
+        Me.BusyLabel13.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'NGLabel13
+        '
+        Me.NGLabel13.AutoSize = True
+        Me.NGLabel13.ForeColor = System.Drawing.Color.White
+        Me.NGLabel13.Location = New System.Drawing.Point(348, 104)
+        Me.NGLabel13.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.NGLabel13.Name = "NGLabel13"
+        Me.NGLabel13.Size = New System.Drawing.Size(17, 12)
+        Me.NGLabel13.TabIndex = 40
+        Me.NGLabel13.Text = "●"
+        Me.NGLabel13.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'OKLabel13
+        '
+        Me.OKLabel13.AutoSize = True
+        Me.OKLabel13.ForeColor = System.Drawing.Color.White
+        Me.OKLabel13.Location = New System.Drawing.Point(372, 104)
+        Me.OKLabel13.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.OKLabel13.Name = "OKLabel13"
+        Me.OKLabel13.Size = New System.Drawing.Size(17, 12)
+        Me.OKLabel13.TabIndex = 41
+        Me.OKLabel13.Text = "●"
+        Me.OKLabel13.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'ErrLabel13
+        '
+        Me.ErrLabel13.AutoSize = True
+        Me.ErrLabel13.ForeColor = System.Drawing.Color.White
+        Me.ErrLabel13.Location = New System.Drawing.Point(395, 104)
+        Me.ErrLabel13.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.ErrLabel13.Name = "ErrLabel13"
+        Me.ErrLabel13.Size = New System.Drawing.Size(17, 12)
+        Me.ErrLabel13.TabIndex = 42
+        Me.ErrLabel13.Text = "●"
+        Me.ErrLabel13.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'RxTextBox13
+        '
+        Me.RxTextBox13.Location = New System.Drawing.Point(224, 102)
+        Me.RxTextBox13.Margin = New System.Windows.Forms.Padding(1, 2, 1, 2)
+        Me.RxTextBox13.Name = "RxTextBox13"
+        Me.RxTextBox13.ReadOnly = True
+        Me.RxTextBox13.Size = New System.Drawing.Size(92, 19)
+        Me.RxTextBox13.TabIndex = 38
+        '
+        'TxTextBox13
+        '
+        Me.TxTextBox13.Location = New System.Drawing.Point(152, 102)
+        Me.TxTextBox13.Margin = New System.Windows.Forms.Padding(1, 2, 1, 2)
+        Me.TxTextBox13.Name = "TxTextBox13"
+        Me.TxTextBox13.Size = New System.Drawing.Size(69, 19)
+        Me.TxTextBox13.TabIndex = 37
+        '
+        'BoxLabe13
+        '
+        Me.BoxLabe13.AutoSize = True
+        Me.BoxLabe13.Location = New System.Drawing.Point(21, 105)
+        Me.BoxLabe13.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.BoxLabe13.Name = "BoxLabe13"
+        Me.BoxLabe13.Size = New System.Drawing.Size(11, 12)
+        Me.BoxLabe13.TabIndex = 33
+        Me.BoxLabe13.Text = "1"
+        Me.BoxLabe13.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'PortLabel13
+        '
+        Me.PortLabel13.AutoSize = True
+        Me.PortLabel13.Location = New System.Drawing.Point(53, 105)
+        Me.PortLabel13.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.PortLabel13.Name = "PortLabel13"
+        Me.PortLabel13.Size = New System.Drawing.Size(11, 12)
+        Me.PortLabel13.TabIndex = 34
+        Me.PortLabel13.Text = "3"
+        Me.PortLabel13.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'UseCheckBox13
+        '
+        Me.UseCheckBox13.AutoSize = True
+        Me.UseCheckBox13.CheckAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.UseCheckBox13.Location = New System.Drawing.Point(85, 105)
+        Me.UseCheckBox13.Margin = New System.Windows.Forms.Padding(1, 2, 1, 2)
+        Me.UseCheckBox13.Name = "UseCheckBox13"
+        Me.UseCheckBox13.Size = New System.Drawing.Size(15, 14)
+        Me.UseCheckBox13.TabIndex = 35
+        Me.UseCheckBox13.UseVisualStyleBackColor = True
+        '
+        'PageNumericUpDown13
+        '
+        Me.PageNumericUpDown13.Location = New System.Drawing.Point(115, 103)
+        Me.PageNumericUpDown13.Margin = New System.Windows.Forms.Padding(1, 2, 1, 2)
+        Me.PageNumericUpDown13.Maximum = New Decimal(New Integer() {20, 0, 0, 0})
+        Me.PageNumericUpDown13.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.PageNumericUpDown13.Name = "PageNumericUpDown13"
+        Me.PageNumericUpDown13.Size = New System.Drawing.Size(32, 19)
+        Me.PageNumericUpDown13.TabIndex = 36
+        Me.PageNumericUpDown13.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.PageNumericUpDown13.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        '
+        'BusyLabel12
+        '
+        Me.BusyLabel12.AutoSize = True
+        Me.BusyLabel12.ForeColor = System.Drawing.Color.White
+        Me.BusyLabel12.Location = New System.Drawing.Point(325, 82)
+        Me.BusyLabel12.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.BusyLabel12.Name = "BusyLabel12"
+        Me.BusyLabel12.Size = New System.Drawing.Size(17, 12)
+        Me.BusyLabel12.TabIndex = 29
+        Me.BusyLabel12.Text = "●"
+        Me.BusyLabel12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'NGLabel12
+        '
+        Me.NGLabel12.AutoSize = True
+        Me.NGLabel12.ForeColor = System.Drawing.Color.White
+        Me.NGLabel12.Location = New System.Drawing.Point(348, 82)
+        Me.NGLabel12.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.NGLabel12.Name = "NGLabel12"
+        Me.NGLabel12.Size = New System.Drawing.Size(17, 12)
+        Me.NGLabel12.TabIndex = 30
+        Me.NGLabel12.Text = "●"
+        Me.NGLabel12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'OKLabel12
+        '
+        Me.OKLabel12.AutoSize = True
+        Me.OKLabel12.ForeColor = System.Drawing.Color.White
+        Me.OKLabel12.Location = New System.Drawing.Point(372, 82)
+        Me.OKLabel12.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.OKLabel12.Name = "OKLabel12"
+        Me.OKLabel12.Size = New System.Drawing.Size(17, 12)
+        Me.OKLabel12.TabIndex = 31
+        Me.OKLabel12.Text = "●"
+        Me.OKLabel12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'ErrLabel12
+        '
+        Me.ErrLabel12.AutoSize = True
+        Me.ErrLabel12.ForeColor = System.Drawing.Color.White
+        Me.ErrLabel12.Location = New System.Drawing.Point(395, 82)
+        Me.ErrLabel12.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.ErrLabel12.Name = "ErrLabel12"
+        Me.ErrLabel12.Size = New System.Drawing.Size(17, 12)
+        Me.ErrLabel12.TabIndex = 32
+        Me.ErrLabel12.Text = "●"
+        Me.ErrLabel12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'RxTextBox12
+        '
+        Me.RxTextBox12.Location = New System.Drawing.Point(224, 80)
+        Me.RxTextBox12.Margin = New System.Windows.Forms.Padding(1, 2, 1, 2)
+        Me.RxTextBox12.Name = "RxTextBox12"
+        Me.RxTextBox12.ReadOnly = True
+        Me.RxTextBox12.Size = New System.Drawing.Size(92, 19)
+        Me.RxTextBox12.TabIndex = 28
+        '
+        'TxTextBox12
+        '
+        Me.TxTextBox12.Location = New System.Drawing.Point(152, 80)
+        Me.TxTextBox12.Margin = New System.Windows.Forms.Padding(1, 2, 1, 2)
+        Me.TxTextBox12.Name = "TxTextBox12"
+        Me.TxTextBox12.Size = New System.Drawing.Size(69, 19)
+        Me.TxTextBox12.TabIndex = 27
+        '
+        'BoxLabel12
+        '
+        Me.BoxLabel12.AutoSize = True
+        Me.BoxLabel12.Location = New System.Drawing.Point(21, 82)
+        Me.BoxLabel12.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.BoxLabel12.Name = "BoxLabel12"
+        Me.BoxLabel12.Size = New System.Drawing.Size(11, 12)
+        Me.BoxLabel12.TabIndex = 23
+        Me.BoxLabel12.Text = "1"
+        Me.BoxLabel12.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'PortLabel12
+        '
+        Me.PortLabel12.AutoSize = True
+        Me.PortLabel12.Location = New System.Drawing.Point(53, 82)
+        Me.PortLabel12.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.PortLabel12.Name = "PortLabel12"
+        Me.PortLabel12.Size = New System.Drawing.Size(11, 12)
+        Me.PortLabel12.TabIndex = 24
+        Me.PortLabel12.Text = "2"
+        Me.PortLabel12.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'UseCheckBox12
+        '
+        Me.UseCheckBox12.AutoSize = True
+        Me.UseCheckBox12.CheckAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.UseCheckBox12.Location = New System.Drawing.Point(85, 82)
+        Me.UseCheckBox12.Margin = New System.Windows.Forms.Padding(1, 2, 1, 2)
+        Me.UseCheckBox12.Name = "UseCheckBox12"
+        Me.UseCheckBox12.Size = New System.Drawing.Size(15, 14)
+        Me.UseCheckBox12.TabIndex = 25
+        Me.UseCheckBox12.UseVisualStyleBackColor = True
+        '
+        'PageNumericUpDown12
+        '
+        Me.PageNumericUpDown12.Location = New System.Drawing.Point(115, 80)
+        Me.PageNumericUpDown12.Margin = New System.Windows.Forms.Padding(1, 2, 1, 2)
+        Me.PageNumericUpDown12.Maximum = New Decimal(New Integer() {20, 0, 0, 0})
+        Me.PageNumericUpDown12.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.PageNumericUpDown12.Name = "PageNumericUpDown12"
+        Me.PageNumericUpDown12.Size = New System.Drawing.Size(32, 19)
+        Me.PageNumericUpDown12.TabIndex = 26
+        Me.PageNumericUpDown12.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.PageNumericUpDown12.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        '
+        'BusyLabel11
+        '
+        Me.BusyLabel11.AutoSize = True
+        Me.BusyLabel11.ForeColor = System.Drawing.Color.White
+        Me.BusyLabel11.Location = New System.Drawing.Point(325, 59)
+        Me.BusyLabel11.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.BusyLabel11.Name = "BusyLabel11"
+        Me.BusyLabel11.Size = New System.Drawing.Size(17, 12)
+        Me.BusyLabel11.TabIndex = 19
+        Me.BusyLabel11.Text = "●"
+        Me.BusyLabel11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'NGLabel11
+        '
+        Me.NGLabel11.AutoSize = True
+        Me.NGLabel11.ForeColor = System.Drawing.Color.White
+        Me.NGLabel11.Location = New System.Drawing.Point(348, 59)
+        Me.NGLabel11.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.NGLabel11.Name = "NGLabel11"
+        Me.NGLabel11.Size = New System.Drawing.Size(17, 12)
+        Me.NGLabel11.TabIndex = 20
+        Me.NGLabel11.Text = "●"
+        Me.NGLabel11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'OKLabel11
+        '
+        Me.OKLabel11.AutoSize = True
+        Me.OKLabel11.ForeColor = System.Drawing.Color.White
+        Me.OKLabel11.Location = New System.Drawing.Point(372, 59)
+        Me.OKLabel11.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.OKLabel11.Name = "OKLabel11"
+        Me.OKLabel11.Size = New System.Drawing.Size(17, 12)
+        Me.OKLabel11.TabIndex = 21
+        Me.OKLabel11.Text = "●"
+        Me.OKLabel11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'ErrLabel11
+        '
+        Me.ErrLabel11.AutoSize = True
+        Me.ErrLabel11.ForeColor = System.Drawing.Color.White
+        Me.ErrLabel11.Location = New System.Drawing.Point(395, 59)
+        Me.ErrLabel11.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.ErrLabel11.Name = "ErrLabel11"
+        Me.ErrLabel11.Size = New System.Drawing.Size(17, 12)
+        Me.ErrLabel11.TabIndex = 22
+        Me.ErrLabel11.Text = "●"
+        Me.ErrLabel11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'RxTextBox11
+        '
+        Me.RxTextBox11.Location = New System.Drawing.Point(224, 58)
+        Me.RxTextBox11.Margin = New System.Windows.Forms.Padding(1, 2, 1, 2)
+        Me.RxTextBox11.Name = "RxTextBox11"
+        Me.RxTextBox11.ReadOnly = True
+        Me.RxTextBox11.Size = New System.Drawing.Size(92, 19)
+        Me.RxTextBox11.TabIndex = 18
+        '
+        'TxTextBox11
+        '
+        Me.TxTextBox11.Location = New System.Drawing.Point(152, 58)
+        Me.TxTextBox11.Margin = New System.Windows.Forms.Padding(1, 2, 1, 2)
+        Me.TxTextBox11.Name = "TxTextBox11"
+        Me.TxTextBox11.Size = New System.Drawing.Size(69, 19)
+        Me.TxTextBox11.TabIndex = 17
+        '
+        'BoxLabel11
+        '
+        Me.BoxLabel11.AutoSize = True
+        Me.BoxLabel11.Location = New System.Drawing.Point(21, 59)
+        Me.BoxLabel11.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.BoxLabel11.Name = "BoxLabel11"
+        Me.BoxLabel11.Size = New System.Drawing.Size(11, 12)
+        Me.BoxLabel11.TabIndex = 13
+        Me.BoxLabel11.Text = "1"
+        Me.BoxLabel11.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'PortLabel11
+        '
+        Me.PortLabel11.AutoSize = True
+        Me.PortLabel11.Location = New System.Drawing.Point(53, 59)
+        Me.PortLabel11.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.PortLabel11.Name = "PortLabel11"
+        Me.PortLabel11.Size = New System.Drawing.Size(11, 12)
+        Me.PortLabel11.TabIndex = 14
+        Me.PortLabel11.Text = "1"
+        Me.PortLabel11.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'UseCheckBox11
+        '
+        Me.UseCheckBox11.AutoSize = True
+        Me.UseCheckBox11.CheckAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.UseCheckBox11.Location = New System.Drawing.Point(85, 59)
+        Me.UseCheckBox11.Margin = New System.Windows.Forms.Padding(1, 2, 1, 2)
+        Me.UseCheckBox11.Name = "UseCheckBox11"
+        Me.UseCheckBox11.Size = New System.Drawing.Size(15, 14)
+        Me.UseCheckBox11.TabIndex = 15
+        Me.UseCheckBox11.UseVisualStyleBackColor = True
+        '
+        'PageNumericUpDown11
+        '
+        Me.PageNumericUpDown11.Location = New System.Drawing.Point(115, 57)
+        Me.PageNumericUpDown11.Margin = New System.Windows.Forms.Padding(1, 2, 1, 2)
+        Me.PageNumericUpDown11.Maximum = New Decimal(New Integer() {20, 0, 0, 0})
+        Me.PageNumericUpDown11.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.PageNumericUpDown11.Name = "PageNumericUpDown11"
+        Me.PageNumericUpDown11.Size = New System.Drawing.Size(32, 19)
+        Me.PageNumericUpDown11.TabIndex = 16
+        Me.PageNumericUpDown11.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.PageNumericUpDown11.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        '
+        'BoxLabel
+        '
+        Me.BoxLabel.AutoSize = True
+        Me.BoxLabel.Location = New System.Drawing.Point(16, 14)
+        Me.BoxLabel.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.BoxLabel.Name = "BoxLabel"
+        Me.BoxLabel.Size = New System.Drawing.Size(25, 12)
+        Me.BoxLabel.TabIndex = 0
+        Me.BoxLabel.Text = "Box"
+        Me.BoxLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'PortLabel
+        '
+        Me.PortLabel.AutoSize = True
+        Me.PortLabel.Location = New System.Drawing.Point(47, 14)
+        Me.PortLabel.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.PortLabel.Name = "PortLabel"
+        Me.PortLabel.Size = New System.Drawing.Size(19, 12)
+        Me.PortLabel.TabIndex = 1
+        Me.PortLabel.Text = "Ch"
+        Me.PortLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'PageLabel
+        '
+        Me.PageLabel.AutoSize = True
+        Me.PageLabel.Location = New System.Drawing.Point(114, 14)
+        Me.PageLabel.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.PageLabel.Name = "PageLabel"
+        Me.PageLabel.Size = New System.Drawing.Size(30, 12)
+        Me.PageLabel.TabIndex = 3
+        Me.PageLabel.Text = "Page"
+        Me.PageLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'OKLabel
+        '
+        Me.OKLabel.AutoSize = True
+        Me.OKLabel.Location = New System.Drawing.Point(368, 14)
+        Me.OKLabel.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.OKLabel.Name = "OKLabel"
+        Me.OKLabel.Size = New System.Drawing.Size(20, 12)
+        Me.OKLabel.TabIndex = 8
+        Me.OKLabel.Text = "OK"
+        Me.OKLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'UseLabel
+        '
+        Me.UseLabel.AutoSize = True
+        Me.UseLabel.Location = New System.Drawing.Point(81, 14)
+        Me.UseLabel.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.UseLabel.Name = "UseLabel"
+        Me.UseLabel.Size = New System.Drawing.Size(25, 12)
+        Me.UseLabel.TabIndex = 2
+        Me.UseLabel.Text = "Use"
+        Me.UseLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'ErrLabel
+        '
+        Me.ErrLabel.AutoSize = True
+        Me.ErrLabel.Location = New System.Drawing.Point(392, 14)
+        Me.ErrLabel.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.ErrLabel.Name = "ErrLabel"
+        Me.ErrLabel.Size = New System.Drawing.Size(20, 12)
+        Me.ErrLabel.TabIndex = 9
+        Me.ErrLabel.Text = "Err"
+        Me.ErrLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'NGLabel
+        '
+        Me.NGLabel.AutoSize = True
+        Me.NGLabel.Location = New System.Drawing.Point(345, 14)
+        Me.NGLabel.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.NGLabel.Name = "NGLabel"
+        Me.NGLabel.Size = New System.Drawing.Size(21, 12)
+        Me.NGLabel.TabIndex = 7
+        Me.NGLabel.Text = "NG"
+        Me.NGLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'TxRabel
+        '
+        Me.TxRabel.AutoSize = True
+        Me.TxRabel.Location = New System.Drawing.Point(179, 14)
+        Me.TxRabel.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.TxRabel.Name = "TxRabel"
+        Me.TxRabel.Size = New System.Drawing.Size(18, 12)
+        Me.TxRabel.TabIndex = 4
+        Me.TxRabel.Text = "Tx"
+        Me.TxRabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'BusyLabel
+        '
+        Me.BusyLabel.AutoSize = True
+        Me.BusyLabel.Location = New System.Drawing.Point(316, 14)
+        Me.BusyLabel.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.BusyLabel.Name = "BusyLabel"
+        Me.BusyLabel.Size = New System.Drawing.Size(31, 12)
+        Me.BusyLabel.TabIndex = 6
+        Me.BusyLabel.Text = "Busy"
+        Me.BusyLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'RxLabel
+        '
+        Me.RxLabel.AutoSize = True
+        Me.RxLabel.Location = New System.Drawing.Point(258, 14)
+        Me.RxLabel.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.RxLabel.Name = "RxLabel"
+        Me.RxLabel.Size = New System.Drawing.Size(19, 12)
+        Me.RxLabel.TabIndex = 5
+        Me.RxLabel.Text = "Rx"
+        Me.RxLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'OptionCommandGroupBox
+        '
+        Me.OptionCommandGroupBox.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.OptionCommandGroupBox.BackColor = System.Drawing.SystemColors.ControlLight
+        Me.OptionCommandGroupBox.Controls.Add(Me.CRCheckBox)
+        Me.OptionCommandGroupBox.Controls.Add(Me.LFCheckBox)
+        Me.OptionCommandGroupBox.Controls.Add(Me.UserCommandTextBox)
+        Me.OptionCommandGroupBox.Controls.Add(Me.CommandSelectComboBox)
+        Me.OptionCommandGroupBox.Controls.Add(Me.CommandSendButton)
+        Me.OptionCommandGroupBox.Enabled = False
+        Me.OptionCommandGroupBox.Location = New System.Drawing.Point(14, 248)
+        Me.OptionCommandGroupBox.Margin = New System.Windows.Forms.Padding(1, 2, 1, 2)
+        Me.OptionCommandGroupBox.Name = "OptionCommandGroupBox"
+        Me.OptionCommandGroupBox.Padding = New System.Windows.Forms.Padding(1, 2, 1, 2)
+        Me.OptionCommandGroupBox.Size = New System.Drawing.Size(198, 102)
+        Me.OptionCommandGroupBox.TabIndex = 2
+        Me.OptionCommandGroupBox.TabStop = False
+        Me.OptionCommandGroupBox.Text = "Option Command"
+        '
+        'CRCheckBox
+        '
+        Me.CRCheckBox.AutoSize = True
+        Me.CRCheckBox.Enabled = False
+        Me.CRCheckBox.Location = New System.Drawing.Point(123, 76)
+        Me.CRCheckBox.Margin = New System.Windows.Forms.Padding(1, 2, 1, 2)
+        Me.CRCheckBox.Name = "CRCheckBox"
+        Me.CRCheckBox.Size = New System.Drawing.Size(36, 16)
+        Me.CRCheckBox.TabIndex = 4
+        Me.CRCheckBox.Text = "Cr"
+        Me.CRCheckBox.UseVisualStyleBackColor = True
+        '
+        'LFCheckBox
+        '
+        Me.LFCheckBox.AutoSize = True
+        Me.LFCheckBox.Enabled = False
+        Me.LFCheckBox.Location = New System.Drawing.Point(160, 76)
+        Me.LFCheckBox.Margin = New System.Windows.Forms.Padding(1, 2, 1, 2)
+        Me.LFCheckBox.Name = "LFCheckBox"
+        Me.LFCheckBox.Size = New System.Drawing.Size(34, 16)
+        Me.LFCheckBox.TabIndex = 3
+        Me.LFCheckBox.Text = "Lf"
+        Me.LFCheckBox.UseVisualStyleBackColor = True
+        '
+        'UserCommandTextBox
+        '
+        Me.UserCommandTextBox.Enabled = False
+        Me.UserCommandTextBox.Location = New System.Drawing.Point(5, 50)
+        Me.UserCommandTextBox.Margin = New System.Windows.Forms.Padding(1, 2, 1, 2)
+        Me.UserCommandTextBox.Name = "UserCommandTextBox"
+        Me.UserCommandTextBox.Size = New System.Drawing.Size(187, 19)
+        Me.UserCommandTextBox.TabIndex = 2
+        '
+        'GenericCommandGroupBox
+        '
+        Me.GenericCommandGroupBox.BackColor = System.Drawing.SystemColors.ControlLight
+        Me.GenericCommandGroupBox.Controls.Add(Me.AllWriteCommandButton)
+        Me.GenericCommandGroupBox.Controls.Add(Me.InitializeCommandButton)
+        Me.GenericCommandGroupBox.Enabled = False
+        Me.GenericCommandGroupBox.Location = New System.Drawing.Point(14, 134)
+        Me.GenericCommandGroupBox.Margin = New System.Windows.Forms.Padding(1, 2, 1, 2)
+        Me.GenericCommandGroupBox.Name = "GenericCommandGroupBox"
+        Me.GenericCommandGroupBox.Padding = New System.Windows.Forms.Padding(1, 2, 1, 2)
+        Me.GenericCommandGroupBox.Size = New System.Drawing.Size(198, 99)
+        Me.GenericCommandGroupBox.TabIndex = 1
+        Me.GenericCommandGroupBox.TabStop = False
+        Me.GenericCommandGroupBox.Text = "Generic Command"
+        '
+        'AllWriteCommandButton
+        '
+        Me.AllWriteCommandButton.Location = New System.Drawing.Point(5, 56)
+        Me.AllWriteCommandButton.Name = "AllWriteCommandButton"
+        Me.AllWriteCommandButton.Size = New System.Drawing.Size(186, 34)
+        Me.AllWriteCommandButton.TabIndex = 1
+        Me.AllWriteCommandButton.Text = "All Write (*1)"
+        Me.AllWriteCommandButton.UseVisualStyleBackColor = True
+        '
+        'InitializeCommandButton
+        '
+        Me.InitializeCommandButton.Location = New System.Drawing.Point(5, 16)
+        Me.InitializeCommandButton.Name = "InitializeCommandButton"
+        Me.InitializeCommandButton.Size = New System.Drawing.Size(186, 34)
+        Me.InitializeCommandButton.TabIndex = 0
+        Me.InitializeCommandButton.Text = "Initialize"
+        Me.InitializeCommandButton.UseVisualStyleBackColor = True
+        '
+        'PortGroupBox
+        '
+        Me.PortGroupBox.BackColor = System.Drawing.SystemColors.ControlLight
+        Me.PortGroupBox.Controls.Add(Me.PortSelectComboBox)
+        Me.PortGroupBox.Controls.Add(Me.SearchPortButton)
+        Me.PortGroupBox.Controls.Add(Me.PortConnectButton)
+        Me.PortGroupBox.Controls.Add(Me.PortDisconnectButton)
+        Me.PortGroupBox.Location = New System.Drawing.Point(14, 20)
+        Me.PortGroupBox.Margin = New System.Windows.Forms.Padding(1, 2, 1, 2)
+        Me.PortGroupBox.Name = "PortGroupBox"
+        Me.PortGroupBox.Padding = New System.Windows.Forms.Padding(1, 2, 1, 2)
+        Me.PortGroupBox.Size = New System.Drawing.Size(198, 97)
+        Me.PortGroupBox.TabIndex = 0
+        Me.PortGroupBox.TabStop = False
+        Me.PortGroupBox.Text = "Port"
+        '
+        'RecievedMessagePanel
+        '
+        Me.RecievedMessagePanel.BackColor = System.Drawing.SystemColors.Control
+        Me.RecievedMessagePanel.Controls.Add(Me.RecievedClearButton)
+        Me.RecievedMessagePanel.Controls.Add(Me.RecievedMessageTextBox)
+        Me.RecievedMessagePanel.Controls.Add(Me.RecievedMessageLabel)
+        Me.RecievedMessagePanel.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.RecievedMessagePanel.Location = New System.Drawing.Point(671, 217)
+        Me.RecievedMessagePanel.Margin = New System.Windows.Forms.Padding(1, 2, 1, 2)
+        Me.RecievedMessagePanel.Name = "RecievedMessagePanel"
+        Me.RecievedMessagePanel.Size = New System.Drawing.Size(217, 233)
+        Me.RecievedMessagePanel.TabIndex = 2
+        '
+        'RecievedClearButton
+        '
+        Me.RecievedClearButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.RecievedClearButton.Location = New System.Drawing.Point(131, 6)
+        Me.RecievedClearButton.Name = "RecievedClearButton"
+        Me.RecievedClearButton.Size = New System.Drawing.Size(82, 23)
+        Me.RecievedClearButton.TabIndex = 1
+        Me.RecievedClearButton.Text = "Clear"
+        Me.RecievedClearButton.UseVisualStyleBackColor = True
+        '
+        'RecievedMessageTextBox
+        '
+        Me.RecievedMessageTextBox.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.RecievedMessageTextBox.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.RecievedMessageTextBox.Location = New System.Drawing.Point(-1, 33)
+        Me.RecievedMessageTextBox.Margin = New System.Windows.Forms.Padding(1, 2, 1, 2)
+        Me.RecievedMessageTextBox.Multiline = True
+        Me.RecievedMessageTextBox.Name = "RecievedMessageTextBox"
+        Me.RecievedMessageTextBox.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.RecievedMessageTextBox.Size = New System.Drawing.Size(219, 200)
+        Me.RecievedMessageTextBox.TabIndex = 2
+        '
+        'RecievedMessageLabel
+        '
+        Me.RecievedMessageLabel.AutoSize = True
+        Me.RecievedMessageLabel.Location = New System.Drawing.Point(3, 11)
+        Me.RecievedMessageLabel.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.RecievedMessageLabel.Name = "RecievedMessageLabel"
+        Me.RecievedMessageLabel.Size = New System.Drawing.Size(101, 12)
+        Me.RecievedMessageLabel.TabIndex = 0
+        Me.RecievedMessageLabel.Text = "Recieved Message"
+        '
+        'SentMessagePanel
+        '
+        Me.SentMessagePanel.BackColor = System.Drawing.SystemColors.Control
+        Me.SentMessagePanel.Controls.Add(Me.SentClearButton)
+        Me.SentMessagePanel.Controls.Add(Me.SentMessageTextBox)
+        Me.SentMessagePanel.Controls.Add(Me.SentMessageLabel)
+        Me.SentMessagePanel.Dock = System.Windows.Forms.DockStyle.Top
+        Me.SentMessagePanel.Location = New System.Drawing.Point(671, 0)
+        Me.SentMessagePanel.Margin = New System.Windows.Forms.Padding(1, 2, 1, 2)
+        Me.SentMessagePanel.Name = "SentMessagePanel"
+        Me.SentMessagePanel.Size = New System.Drawing.Size(217, 217)
+        Me.SentMessagePanel.TabIndex = 1
+        '
+        'SentClearButton
+        '
+        Me.SentClearButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.SentClearButton.Location = New System.Drawing.Point(131, 6)
+        Me.SentClearButton.Name = "SentClearButton"
+        Me.SentClearButton.Size = New System.Drawing.Size(82, 23)
+        Me.SentClearButton.TabIndex = 1
+        Me.SentClearButton.Text = "Clear"
+        Me.SentClearButton.UseVisualStyleBackColor = True
+        '
+        'SentMessageTextBox
+        '
+        Me.SentMessageTextBox.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.SentMessageTextBox.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.SentMessageTextBox.Location = New System.Drawing.Point(-1, 33)
+        Me.SentMessageTextBox.Margin = New System.Windows.Forms.Padding(1, 2, 1, 2)
+        Me.SentMessageTextBox.Multiline = True
+        Me.SentMessageTextBox.Name = "SentMessageTextBox"
+        Me.SentMessageTextBox.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.SentMessageTextBox.Size = New System.Drawing.Size(219, 184)
+        Me.SentMessageTextBox.TabIndex = 2
+        '
+        'SentMessageLabel
+        '
+        Me.SentMessageLabel.AutoSize = True
+        Me.SentMessageLabel.Location = New System.Drawing.Point(3, 11)
+        Me.SentMessageLabel.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.SentMessageLabel.Name = "SentMessageLabel"
+        Me.SentMessageLabel.Size = New System.Drawing.Size(77, 12)
+        Me.SentMessageLabel.TabIndex = 0
+        Me.SentMessageLabel.Text = "Sent Message"
+        '
+        'Splitter1
+        '
+        Me.Splitter1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Splitter1.Location = New System.Drawing.Point(671, 217)
+        Me.Splitter1.Margin = New System.Windows.Forms.Padding(1, 2, 1, 2)
+        Me.Splitter1.Name = "Splitter1"
+        Me.Splitter1.Size = New System.Drawing.Size(217, 2)
+        Me.Splitter1.TabIndex = 61
+        Me.Splitter1.TabStop = False
+        '
+        'sp
+        '
+        Me.sp.BaudRate = 38400
+        Me.sp.Handshake = System.IO.Ports.Handshake.RequestToSend
+        Me.sp.ReadTimeout = 1000
+        Me.sp.WriteTimeout = 1000
+        '
+        'GangSampleForm
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(888, 450)
+        Me.Controls.Add(Me.Splitter1)
+        Me.Controls.Add(Me.RecievedMessagePanel)
+        Me.Controls.Add(Me.SentMessagePanel)
+        Me.Controls.Add(Me.MainPanel)
+        Me.Margin = New System.Windows.Forms.Padding(1, 2, 1, 2)
+        Me.MinimumSize = New System.Drawing.Size(894, 473)
+        Me.Name = "GangSampleForm"
+        Me.Text = "GangHostSample"
+        Me.MainPanel.ResumeLayout(False)
+        Me.CommandOptionGroupBox.ResumeLayout(False)
+        Me.CommandOptionGroupBox.PerformLayout()
+        CType(Me.ParamNumericUpDown, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TablePanel.ResumeLayout(False)
+        Me.TablePanel.PerformLayout()
+        CType(Me.PageNumericUpDown34, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PageNumericUpDown84, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PageNumericUpDown83, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PageNumericUpDown82, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PageNumericUpDown81, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PageNumericUpDown74, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PageNumericUpDown73, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PageNumericUpDown72, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PageNumericUpDown71, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PageNumericUpDown64, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PageNumericUpDown63, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PageNumericUpDown62, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PageNumericUpDown61, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PageNumericUpDown54, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PageNumericUpDown53, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PageNumericUpDown52, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PageNumericUpDown51, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PageNumericUpDown44, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PageNumericUpDown43, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PageNumericUpDown42, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PageNumericUpDown41, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PageNumericUpDown33, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PageNumericUpDown32, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PageNumericUpDown31, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PageNumericUpDown24, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PageNumericUpDown23, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PageNumericUpDown22, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PageNumericUpDown21, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PageNumericUpDownAll, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PageNumericUpDown14, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PageNumericUpDown13, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PageNumericUpDown12, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PageNumericUpDown11, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.OptionCommandGroupBox.ResumeLayout(False)
+        Me.OptionCommandGroupBox.PerformLayout()
+        Me.GenericCommandGroupBox.ResumeLayout(False)
+        Me.PortGroupBox.ResumeLayout(False)
+        Me.RecievedMessagePanel.ResumeLayout(False)
+        Me.RecievedMessagePanel.PerformLayout()
+        Me.SentMessagePanel.ResumeLayout(False)
+        Me.SentMessagePanel.PerformLayout()
+        Me.ResumeLayout(False)
+
+    End Sub
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class GangSampleForm
+    Inherits System.Windows.Forms.Form
+
+End Class
