@@ -6,9 +6,6 @@ Imports Microsoft.Win32
 Partial Public Class GangSampleForm
     Inherits System.Windows.Forms.Form
 
-    'PortClass
-    Private Property SerialPort As PortClass
-
 
 #Region " Designer "
 

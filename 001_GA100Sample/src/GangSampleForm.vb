@@ -127,6 +127,8 @@ Partial Public Class GangSampleForm
         Dim AllButton As New AllClass(UseCheckBoxAll, PageNumericUpDownAll)
         Dim UserCommandClass As New UserTextBoxClasas(UserCommandTextBox, CRCheckBox, LFCheckBox)
         Me.Connect = New ConnectClass(TerminalList, SerialPort, AllButton, UserCommandClass)
+        ' The designer's Parameter value was set before Connect existed.
+        Connect.Param = Convert.ToInt32(ParamNumericUpDown.Value)
 
         ' Setting the index fires CommandSelectComboBox_SelectedIndexChanged, which sets the
         ' initial enabled state of the user command controls.
@@ -134,7 +136,7 @@ Partial Public Class GangSampleForm
     End Sub
 
     Private Function Port(ByVal Terminal As Integer, ByVal PortNo As Integer) As ISPStateClass
-        Return TerminalList.Item(Terminal).Item(PortNo)
+        Return TerminalList(Terminal)(PortNo)
     End Function
 
 #Region "Command Select Method"

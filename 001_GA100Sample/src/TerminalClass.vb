@@ -47,6 +47,17 @@ Public Class TerminalClass
         BoxNum = num
     End Sub
 
+    ''' <summary>
+    ''' Writes the command's text to each port whose box bit and port bit are both set in it.
+    ''' </summary>
+    Public Sub WriteCommand(ByVal com As CommandClass.ISPCommand)
+        For Each isp As ISPStateClass In _ISPList
+            If (com.Box And CInt(2 ^ (BoxNum - 1))) <> 0 AndAlso (com.Port And CInt(2 ^ (isp.PortNum - 1))) <> 0 Then
+                isp.Write(com.Text)
+            End If
+        Next
+    End Sub
+
     Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
         Return IEnumerable_GetEnumerator()
     End Function

@@ -11,9 +11,18 @@ Partial Public Class GangSampleForm
 
     'Box数
     '必要に応じてフォームを追加してください
+    ''' <summary>
+    ''' ReadOnly auto-property, so it can be set only in a constructor, in an initializer, or
+    ''' through its hidden _BoxMax backing field; no handler can resize the grid afterwards by
+    ''' assigning BoxMax.
+    ''' </summary>
     Public ReadOnly Property BoxMax As Integer = 8
 
     'Port数
+    ''' <summary>
+    ''' Same rule as BoxMax. The slot controls below are declared only for a first digit of 1 to 8
+    ''' and a second digit of 1 to 4, so any size above that has no controls to show it.
+    ''' </summary>
     Public ReadOnly Property PortMax As Integer = 4
 
     'Windows フォーム デザイナーで必要です。
@@ -149,6 +158,8 @@ Partial Public Class GangSampleForm
 
         ' Connect is created only after the list is filled, so it receives every box and slot.
         Connect = New ConnectClass(TerminalList, SerialPort)
+        ' The designer's Parameter value was set before Connect existed.
+        Connect.Param = Convert.ToInt32(ParamNumericUpDown.Value)
 
         ' Selecting the first item means the send button never passes an index of -1.
         CommandSelectComboBox.SelectedIndex = 0
@@ -235,7 +246,7 @@ Partial Public Class GangSampleForm
 
         TerminalList.ForEach(Sub(t)
                                  For Each isp As ISPStateClass In t
-                                     isp.UseISP.Checked = CType(sender, CheckBox).Checked
+                                     isp.UseCheckBox.Checked = CType(sender, CheckBox).Checked
                                  Next
                              End Sub)
 

@@ -14,17 +14,6 @@ Partial Public Class GangSampleForm
     ''' reach this form through Handles clauses; AddHandler would be needed.
     ''' </summary>
     Private Connect As ConnectClass
-    ''' <summary>
-    ''' ReadOnly auto-property, so it can be set only in a constructor, in an initializer, or
-    ''' through its hidden _BoxMax backing field; no handler can resize the grid afterwards by
-    ''' assigning BoxMax.
-    ''' </summary>
-    ReadOnly Property BoxMax As Integer
-    ''' <summary>
-    ''' Same rule as BoxMax. The slot controls below are declared only for a first digit of 1 to 8
-    ''' and a second digit of 1 to 4, so any size above that has no controls to show it.
-    ''' </summary>
-    ReadOnly Property PortMax As Integer
 
     'メインポートの選択コンボボックス
     ''' <summary>
