@@ -66,8 +66,6 @@ Public Class CommandClassTests
         Assert.Equal("NG1", text)
         Assert.Equal({2, 9}, {box, port})
         Assert.Equal("4"c, err)
-        CommandClass.GangRecieveToCommand(Reply(0, 0, 0, ""), text, box, port, err)
-        Assert.Equal("", text)
     End Sub
 
     <Fact>

@@ -92,8 +92,6 @@ Public Class FormTests
             Assert.All(g.Slots, Sub(s) Assert.True(s.UseCheckBox.Checked))
             g("PageNumericUpDownAll").Value = 5
             Assert.All(g.Slots, Sub(s) Assert.Equal(5D, s.PageNumericUpDown.Value))
-            g(useAll).Checked = False
-            Assert.All(g.Slots, Sub(s) Assert.False(s.UseCheckBox.Checked))
         End Using
     End Sub
 

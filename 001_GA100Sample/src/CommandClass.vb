@@ -59,7 +59,7 @@ Public Class CommandClass
                 text = "#COM" & param
             Case CommandList.UserCommand
                 text = _UserText.Text
-            Case Else
+            Case Else ' Detect
                 text = "#D"
         End Select
 
