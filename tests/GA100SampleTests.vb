@@ -19,6 +19,10 @@ Public Class GA100SampleTests
             g.Click("PortConnectButton")
             Assert.All(Groups, Sub(n) Assert.True(g(n).Enabled))
             Assert.All(g.Slots, Sub(s) Assert.False(s.Exist OrElse s.Enabled))
+            g.Detect()
+            g("UseCheckBoxAll").Checked = True
+            g.Click("PortConnectButton")
+            Assert.False(g("UseCheckBoxAll").Enabled)
             g("PortSelectComboBox").Items.Add("COM9")
             g("PortSelectComboBox").SelectedIndex = 1
             Assert.All(Groups, Sub(n) Assert.False(g(n).Enabled))

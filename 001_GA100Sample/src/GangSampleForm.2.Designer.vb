@@ -601,7 +601,7 @@ Partial Class GangSampleForm
         Me.Label126.Enabled = False
         Me.Label126.Location = New System.Drawing.Point(53, 698)
         Me.Label126.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
-        Me.Label126.Name = "Label126"
+        Me.Label126.Name = "PortLabel74"
         Me.Label126.Size = New System.Drawing.Size(11, 12)
         Me.Label126.TabIndex = 285
         Me.Label126.Text = "4"

@@ -688,7 +688,7 @@ Partial Class GangSampleForm
         Me.BoxLabe13.AutoSize = True
         Me.BoxLabe13.Location = New System.Drawing.Point(21, 105)
         Me.BoxLabe13.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
-        Me.BoxLabe13.Name = "BoxLabe13"
+        Me.BoxLabe13.Name = "BoxLabel13"
         Me.BoxLabe13.Size = New System.Drawing.Size(11, 12)
         Me.BoxLabe13.TabIndex = 33
         Me.BoxLabe13.Text = "1"

@@ -34,16 +34,16 @@ Partial Public Class GangSampleForm
         For Index1 As Integer = 1 To TerminalMax
             Dim List As New List(Of ISPStateClass)
             For Index2 As Integer = 1 To PortMax
-                Dim BoxLabel As New Label
-                Dim PortLabel As New Label
-                Dim BusyLabel As New Label
-                Dim NGLabel As New Label
-                Dim OKLabel As New Label
-                Dim ErrLabel As New Label
-                Dim UseCheckBox As New CheckBox
-                Dim PageNumericUpDown As New NumericUpDown
-                Dim TxTextBox As New TextBox
-                Dim RxTextBox As New TextBox
+                Dim BoxLabel As Label = Nothing
+                Dim PortLabel As Label = Nothing
+                Dim BusyLabel As Label = Nothing
+                Dim NGLabel As Label = Nothing
+                Dim OKLabel As Label = Nothing
+                Dim ErrLabel As Label = Nothing
+                Dim UseCheckBox As CheckBox = Nothing
+                Dim PageNumericUpDown As NumericUpDown = Nothing
+                Dim TxTextBox As TextBox = Nothing
+                Dim RxTextBox As TextBox = Nothing
                 ' Only direct children of TablePanel are searched. A control placed inside a
                 ' nested container is never matched.
                 For Each c As Control In Me.TablePanel.Controls
@@ -272,8 +272,8 @@ Partial Public Class GangSampleForm
                 p.UseCheckBox.Checked = False
             Next
         Next
-        UseCheckBoxAll.Enabled = False
         UseCheckBoxAll.Checked = False
+        UseCheckBoxAll.Enabled = False
         PageNumericUpDownAll.Enabled = False
     End Sub
     Private Sub ClearButton_Click(sender As Object, e As EventArgs) Handles RecievedClearButton.Click, SentClearButton.Click

@@ -515,7 +515,7 @@ Partial Class GangSampleForm
         Me.Label126.AutoSize = True
         Me.Label126.Location = New System.Drawing.Point(115, 1396)
         Me.Label126.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
-        Me.Label126.Name = "Label126"
+        Me.Label126.Name = "PortLabel74"
         Me.Label126.Size = New System.Drawing.Size(22, 24)
         Me.Label126.TabIndex = 285
         Me.Label126.Text = "4"

@@ -44,25 +44,25 @@ Partial Public Class GangSampleForm
 
             For j = 1 To PortMax
 
-                Dim BLabel = New Label
+                Dim BLabel As Label = Nothing
 
-                Dim PLabel = New Label
+                Dim PLabel As Label = Nothing
 
-                Dim chBox = New CheckBox
+                Dim chBox As CheckBox = Nothing
 
-                Dim nud = New NumericUpDown
+                Dim nud As NumericUpDown = Nothing
 
-                Dim tbT = New TextBox
+                Dim tbT As TextBox = Nothing
 
-                Dim tbR = New TextBox
+                Dim tbR As TextBox = Nothing
 
-                Dim bsy = New Label
+                Dim bsy As Label = Nothing
 
-                Dim ng = New Label
+                Dim ng As Label = Nothing
 
-                Dim ok = New Label
+                Dim ok As Label = Nothing
 
-                Dim er = New Label
+                Dim er As Label = Nothing
 
                 For Each ctrl As Control In TablePanel.Controls
 

@@ -414,7 +414,7 @@ Partial Class GangSampleForm
         Me.BoxLabe13.AutoSize = True
         Me.BoxLabe13.Location = New System.Drawing.Point(46, 210)
         Me.BoxLabe13.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
-        Me.BoxLabe13.Name = "BoxLabe13"
+        Me.BoxLabe13.Name = "BoxLabel13"
         Me.BoxLabe13.Size = New System.Drawing.Size(22, 24)
         Me.BoxLabe13.TabIndex = 33
         Me.BoxLabe13.Text = "1"
