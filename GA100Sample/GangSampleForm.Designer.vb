@@ -1,3 +1,15 @@
+Option Strict Off
+Option Explicit On
+
+Imports System
+Imports Microsoft.VisualBasic
+Imports Microsoft.VisualBasic.ControlChars
+Imports libGA100
+Imports GA100Sample.Common
+Imports System.IO.Ports
+Imports System.Threading.Thread
+Imports Microsoft.Win32
+
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class GangSampleForm
     Inherits System.Windows.Forms.Form
@@ -369,5 +381,9 @@ Partial Class GangSampleForm
     Friend WithEvents UserCommandTextBox As System.Windows.Forms.TextBox
     Friend WithEvents CRCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents LFCheckBox As System.Windows.Forms.CheckBox
+
+#Region " Designer "
+
+#End Region
 
 End Class

@@ -1,4 +1,0 @@
-Partial Class GangSampleForm
-    Inherits System.Windows.Forms.Form
-
-End Class
