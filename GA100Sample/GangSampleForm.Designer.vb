@@ -48,7 +48,7 @@ Partial Class GangSampleForm
     Friend WithEvents UseLabel As System.Windows.Forms.Label
     Friend WithEvents ErrLabel As System.Windows.Forms.Label
     Friend WithEvents NGLabel As System.Windows.Forms.Label
-    Friend WithEvents TxRabel As System.Windows.Forms.Label
+    Friend WithEvents TxLabel As System.Windows.Forms.Label
     Friend WithEvents BusyLabel As System.Windows.Forms.Label
     Friend WithEvents RxLabel As System.Windows.Forms.Label
     Friend WithEvents BusyLabel84 As System.Windows.Forms.Label
@@ -98,7 +98,7 @@ Partial Class GangSampleForm
     Friend WithEvents RxTextBox74 As System.Windows.Forms.TextBox
     Friend WithEvents TxTextBox74 As System.Windows.Forms.TextBox
     Friend WithEvents BoxLabel74 As System.Windows.Forms.Label
-    Friend WithEvents Label126 As System.Windows.Forms.Label
+    Friend WithEvents PortLabel74 As System.Windows.Forms.Label
     Friend WithEvents UseCheckBox74 As System.Windows.Forms.CheckBox
     Friend WithEvents PageNumericUpDown74 As System.Windows.Forms.NumericUpDown
     Friend WithEvents BusyLabel73 As System.Windows.Forms.Label
@@ -348,7 +348,7 @@ Partial Class GangSampleForm
     Friend WithEvents ErrLabel13 As System.Windows.Forms.Label
     Friend WithEvents RxTextBox13 As System.Windows.Forms.TextBox
     Friend WithEvents TxTextBox13 As System.Windows.Forms.TextBox
-    Friend WithEvents BoxLabe13 As System.Windows.Forms.Label
+    Friend WithEvents BoxLabel13 As System.Windows.Forms.Label
     Friend WithEvents PortLabel13 As System.Windows.Forms.Label
     Friend WithEvents UseCheckBox13 As System.Windows.Forms.CheckBox
     Friend WithEvents PageNumericUpDown13 As System.Windows.Forms.NumericUpDown

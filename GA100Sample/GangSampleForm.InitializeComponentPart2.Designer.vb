@@ -595,18 +595,18 @@ Partial Class GangSampleForm
         Me.BoxLabel74.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.BoxLabel74.Visible = False
         '
-        'Label126
+        'PortLabel74
         '
-        Me.Label126.AutoSize = True
-        Me.Label126.Enabled = False
-        Me.Label126.Location = New System.Drawing.Point(53, 698)
-        Me.Label126.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
-        Me.Label126.Name = "PortLabel74"
-        Me.Label126.Size = New System.Drawing.Size(11, 12)
-        Me.Label126.TabIndex = 285
-        Me.Label126.Text = "4"
-        Me.Label126.TextAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.Label126.Visible = False
+        Me.PortLabel74.AutoSize = True
+        Me.PortLabel74.Enabled = False
+        Me.PortLabel74.Location = New System.Drawing.Point(53, 698)
+        Me.PortLabel74.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.PortLabel74.Name = "PortLabel74"
+        Me.PortLabel74.Size = New System.Drawing.Size(11, 12)
+        Me.PortLabel74.TabIndex = 285
+        Me.PortLabel74.Text = "4"
+        Me.PortLabel74.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.PortLabel74.Visible = False
         '
         'UseCheckBox74
         '

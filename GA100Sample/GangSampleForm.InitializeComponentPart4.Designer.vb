@@ -683,16 +683,16 @@ Partial Class GangSampleForm
         Me.TxTextBox13.Size = New System.Drawing.Size(69, 19)
         Me.TxTextBox13.TabIndex = 37
         '
-        'BoxLabe13
+        'BoxLabel13
         '
-        Me.BoxLabe13.AutoSize = True
-        Me.BoxLabe13.Location = New System.Drawing.Point(21, 105)
-        Me.BoxLabe13.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
-        Me.BoxLabe13.Name = "BoxLabel13"
-        Me.BoxLabe13.Size = New System.Drawing.Size(11, 12)
-        Me.BoxLabe13.TabIndex = 33
-        Me.BoxLabe13.Text = "1"
-        Me.BoxLabe13.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.BoxLabel13.AutoSize = True
+        Me.BoxLabel13.Location = New System.Drawing.Point(21, 105)
+        Me.BoxLabel13.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.BoxLabel13.Name = "BoxLabel13"
+        Me.BoxLabel13.Size = New System.Drawing.Size(11, 12)
+        Me.BoxLabel13.TabIndex = 33
+        Me.BoxLabel13.Text = "1"
+        Me.BoxLabel13.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'PortLabel13
         '
@@ -1025,16 +1025,16 @@ Partial Class GangSampleForm
         Me.NGLabel.Text = "NG"
         Me.NGLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'TxRabel
+        'TxLabel
         '
-        Me.TxRabel.AutoSize = True
-        Me.TxRabel.Location = New System.Drawing.Point(179, 14)
-        Me.TxRabel.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
-        Me.TxRabel.Name = "TxRabel"
-        Me.TxRabel.Size = New System.Drawing.Size(18, 12)
-        Me.TxRabel.TabIndex = 4
-        Me.TxRabel.Text = "Tx"
-        Me.TxRabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.TxLabel.AutoSize = True
+        Me.TxLabel.Location = New System.Drawing.Point(179, 14)
+        Me.TxLabel.Margin = New System.Windows.Forms.Padding(1, 0, 1, 0)
+        Me.TxLabel.Name = "TxLabel"
+        Me.TxLabel.Size = New System.Drawing.Size(18, 12)
+        Me.TxLabel.TabIndex = 4
+        Me.TxLabel.Text = "Tx"
+        Me.TxLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'BusyLabel
         '

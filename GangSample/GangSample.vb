@@ -6,7 +6,7 @@ Partial Public Class GangSampleForm
 
     Friend WithEvents PageNumericUpDown21 As NumericUpDown
     Friend WithEvents BoxLabelALL As Label
-    Friend WithEvents UseCheclBoxAll As CheckBox
+    Friend WithEvents UseCheckBoxAll As CheckBox
     Friend WithEvents PageNumericUpDownAll As NumericUpDown
     Friend WithEvents BusyLabel14 As Label
     Friend WithEvents NGLabel14 As Label
@@ -24,7 +24,7 @@ Partial Public Class GangSampleForm
     Friend WithEvents ErrLabel13 As Label
     Friend WithEvents RxTextBox13 As TextBox
     Friend WithEvents TxTextBox13 As TextBox
-    Friend WithEvents BoxLabe13 As Label
+    Friend WithEvents BoxLabel13 As Label
     Friend WithEvents PortLabel13 As Label
     Friend WithEvents UseCheckBox13 As CheckBox
     Friend WithEvents PageNumericUpDown13 As NumericUpDown

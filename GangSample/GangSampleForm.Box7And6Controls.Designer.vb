@@ -7,7 +7,7 @@ Partial Class GangSampleForm
     Friend WithEvents RxTextBox74 As System.Windows.Forms.TextBox
     Friend WithEvents TxTextBox74 As System.Windows.Forms.TextBox
     Friend WithEvents BoxLabel74 As System.Windows.Forms.Label
-    Friend WithEvents Label126 As System.Windows.Forms.Label
+    Friend WithEvents PortLabel74 As System.Windows.Forms.Label
     Friend WithEvents UseCheckBox74 As System.Windows.Forms.CheckBox
     Friend WithEvents PageNumericUpDown74 As System.Windows.Forms.NumericUpDown
     Friend WithEvents BusyLabel73 As System.Windows.Forms.Label

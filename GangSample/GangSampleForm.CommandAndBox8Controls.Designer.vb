@@ -32,7 +32,7 @@ Partial Class GangSampleForm
     Friend WithEvents UseLabel As System.Windows.Forms.Label
     Friend WithEvents ErrLabel As System.Windows.Forms.Label
     Friend WithEvents NGLabel As System.Windows.Forms.Label
-    Friend WithEvents TxRabel As System.Windows.Forms.Label
+    Friend WithEvents TxLabel As System.Windows.Forms.Label
     Friend WithEvents BusyLabel As System.Windows.Forms.Label
     Friend WithEvents RxLabel As System.Windows.Forms.Label
     Friend WithEvents BusyLabel84 As System.Windows.Forms.Label

@@ -242,7 +242,7 @@ Partial Public Class GangSampleForm
 
     End Sub
 
-    Private Sub UseCheclBoxAll_CheckedChanged(sender As Object, e As EventArgs) Handles UseCheclBoxAll.CheckedChanged
+    Private Sub UseCheckBoxAll_CheckedChanged(sender As Object, e As EventArgs) Handles UseCheckBoxAll.CheckedChanged
 
         TerminalList.ForEach(Sub(t)
                                  For Each isp As ISPStateClass In t

@@ -510,16 +510,16 @@ Partial Class GangSampleForm
         Me.BoxLabel74.Text = "7"
         Me.BoxLabel74.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'Label126
+        'PortLabel74
         '
-        Me.Label126.AutoSize = True
-        Me.Label126.Location = New System.Drawing.Point(115, 1396)
-        Me.Label126.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
-        Me.Label126.Name = "PortLabel74"
-        Me.Label126.Size = New System.Drawing.Size(22, 24)
-        Me.Label126.TabIndex = 285
-        Me.Label126.Text = "4"
-        Me.Label126.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.PortLabel74.AutoSize = True
+        Me.PortLabel74.Location = New System.Drawing.Point(115, 1396)
+        Me.PortLabel74.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
+        Me.PortLabel74.Name = "PortLabel74"
+        Me.PortLabel74.Size = New System.Drawing.Size(22, 24)
+        Me.PortLabel74.TabIndex = 285
+        Me.PortLabel74.Text = "4"
+        Me.PortLabel74.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'UseCheckBox74
         '

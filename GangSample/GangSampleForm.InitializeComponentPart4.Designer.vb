@@ -211,16 +211,16 @@ Partial Class GangSampleForm
         Me.BoxLabelALL.Text = "All"
         Me.BoxLabelALL.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'UseCheclBoxAll
+        'UseCheckBoxAll
         '
-        Me.UseCheclBoxAll.AutoSize = True
-        Me.UseCheclBoxAll.CheckAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.UseCheclBoxAll.Location = New System.Drawing.Point(184, 72)
-        Me.UseCheclBoxAll.Margin = New System.Windows.Forms.Padding(2, 4, 2, 4)
-        Me.UseCheclBoxAll.Name = "UseCheclBoxAll"
-        Me.UseCheclBoxAll.Size = New System.Drawing.Size(28, 27)
-        Me.UseCheclBoxAll.TabIndex = 11
-        Me.UseCheclBoxAll.UseVisualStyleBackColor = True
+        Me.UseCheckBoxAll.AutoSize = True
+        Me.UseCheckBoxAll.CheckAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.UseCheckBoxAll.Location = New System.Drawing.Point(184, 72)
+        Me.UseCheckBoxAll.Margin = New System.Windows.Forms.Padding(2, 4, 2, 4)
+        Me.UseCheckBoxAll.Name = "UseCheckBoxAll"
+        Me.UseCheckBoxAll.Size = New System.Drawing.Size(28, 27)
+        Me.UseCheckBoxAll.TabIndex = 11
+        Me.UseCheckBoxAll.UseVisualStyleBackColor = True
         '
         'PageNumericUpDownAll
         '
@@ -409,16 +409,16 @@ Partial Class GangSampleForm
         Me.TxTextBox13.Size = New System.Drawing.Size(145, 31)
         Me.TxTextBox13.TabIndex = 37
         '
-        'BoxLabe13
+        'BoxLabel13
         '
-        Me.BoxLabe13.AutoSize = True
-        Me.BoxLabe13.Location = New System.Drawing.Point(46, 210)
-        Me.BoxLabe13.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
-        Me.BoxLabe13.Name = "BoxLabel13"
-        Me.BoxLabe13.Size = New System.Drawing.Size(22, 24)
-        Me.BoxLabe13.TabIndex = 33
-        Me.BoxLabe13.Text = "1"
-        Me.BoxLabe13.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.BoxLabel13.AutoSize = True
+        Me.BoxLabel13.Location = New System.Drawing.Point(46, 210)
+        Me.BoxLabel13.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
+        Me.BoxLabel13.Name = "BoxLabel13"
+        Me.BoxLabel13.Size = New System.Drawing.Size(22, 24)
+        Me.BoxLabel13.TabIndex = 33
+        Me.BoxLabel13.Text = "1"
+        Me.BoxLabel13.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'PortLabel13
         '
@@ -751,16 +751,16 @@ Partial Class GangSampleForm
         Me.NGLabel.Text = "NG"
         Me.NGLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'TxRabel
+        'TxLabel
         '
-        Me.TxRabel.AutoSize = True
-        Me.TxRabel.Location = New System.Drawing.Point(388, 28)
-        Me.TxRabel.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
-        Me.TxRabel.Name = "TxRabel"
-        Me.TxRabel.Size = New System.Drawing.Size(35, 24)
-        Me.TxRabel.TabIndex = 4
-        Me.TxRabel.Text = "Tx"
-        Me.TxRabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.TxLabel.AutoSize = True
+        Me.TxLabel.Location = New System.Drawing.Point(388, 28)
+        Me.TxLabel.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
+        Me.TxLabel.Name = "TxLabel"
+        Me.TxLabel.Size = New System.Drawing.Size(35, 24)
+        Me.TxLabel.TabIndex = 4
+        Me.TxLabel.Text = "Tx"
+        Me.TxLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'BusyLabel
         '

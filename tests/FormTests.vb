@@ -82,13 +82,11 @@ Public Class FormTests
         End Using
     End Sub
 
-    <Theory>
-    <InlineData("GA100Sample", "UseCheckBoxAll")>
-    <InlineData("GangSample", "UseCheclBoxAll")>
-    Public Sub AllBoxes_TickAndPageEveryPort(ByVal program As String, ByVal useAll As String)
+    <Theory, MemberData(NameOf(Programs))>
+    Public Sub AllBoxes_TickAndPageEveryPort(ByVal program As String)
         Using g As New Driver(program)
             g.Detect()
-            g(useAll).Checked = True
+            g("UseCheckBoxAll").Checked = True
             Assert.All(g.Slots, Sub(s) Assert.True(s.UseCheckBox.Checked))
             g("PageNumericUpDownAll").Value = 5
             Assert.All(g.Slots, Sub(s) Assert.Equal(5D, s.PageNumericUpDown.Value))
