@@ -107,12 +107,12 @@ Public Class ConnectClass
             rxtext.AppendText(CommandClass.Ascii2Text(recieve))
 
             Dim textrec As String = ""
-            Dim PortNum As Integer
-            Dim ModelNum As Integer
+            Dim box As Integer
+            Dim port As Integer
             Dim error_state As Char
 
             Try
-                CommandClass.GangRecieveToCommand(recieve, textrec, PortNum, ModelNum, error_state)
+                CommandClass.GangRecieveToCommand(recieve, textrec, box, port, error_state)
             Catch ex As CommandClass.FormatDifferentException
                 rxtext.AppendText("受信フォーマット異常です。" & vbCrLf)
                 Exit Sub
@@ -153,7 +153,7 @@ Public Class ConnectClass
 
                 ' A reply with both masks zero and some text is taken as the detect answer; its
                 ' first character is read as the highest box number present.
-                If (PortNum = 0 AndAlso ModelNum = 0 AndAlso textrec.Length > 0) Then
+                If (box = 0 AndAlso port = 0 AndAlso textrec.Length > 0) Then
                     If Terminal.BoxNum <= CInt(textrec.Substring(0, 1)) Then
                         For Each isp As ISPStateClass In Terminal
                             isp.Exist = True
@@ -165,9 +165,9 @@ Public Class ConnectClass
                     all.numeric.Enabled = True
                 Else
                     For Each isp As ISPStateClass In Terminal
-                        ' The reply's PortNum is read as a box bit mask and ModelNum as a port bit
-                        ' mask, so box 2 port 3 matches when bit 2 and bit 4 are set.
-                        If (CInt(2 ^ (Terminal.BoxNum - 1)) And PortNum) <> 0 AndAlso (CInt(2 ^ (isp.PortNum - 1)) And ModelNum) <> 0 Then
+                        ' The reply's box and port are bit masks, so box 2 port 3 matches when bit 2
+                        ' and bit 4 are set.
+                        If (CInt(2 ^ (Terminal.BoxNum - 1)) And box) <> 0 AndAlso (CInt(2 ^ (isp.PortNum - 1)) And port) <> 0 Then
                             isp.Recieve(textrec, CommandClass.ISPComCheck(textrec))
                         End If
                     Next

@@ -22,19 +22,19 @@ Public Class ConnectClass
             charlist.Add(com.GetGangCommand(CommandClass.CommandList.Detect, 0, 0, 1, 0))
         Else
             For Each term In TerminalList
-                For Each ISPStateClass As ISPStateClass In term
-                    If ISPStateClass.Enabled Then
-                        If ISPStateClass.UseCheckBox.Checked Then
-                            If ISPStateClass.PortNum > 0 Then
+                For Each isp As ISPStateClass In term
+                    If isp.Enabled Then
+                        If isp.UseCheckBox.Checked Then
+                            If isp.PortNum > 0 Then
                                 If term.BoxNum > 0 Then
                                     Dim port As Integer = 0
                                     Dim box As Integer = 0
                                     ' Box and port go out as one-hot bit masks, e.g. PortNum 3
                                     ' gives 4 and BoxNum 2 gives 2. The > 0 checks above keep both
                                     ' masks at 1 or more.
-                                    port = CInt(2 ^ (ISPStateClass.PortNum - 1))
+                                    port = CInt(2 ^ (isp.PortNum - 1))
                                     box = CInt(2 ^ (term.BoxNum - 1))
-                                    charlist.Add(com.GetGangCommand(command, box, port, Convert.ToInt32(ISPStateClass.PageNumericUpDown.Value), Param))
+                                    charlist.Add(com.GetGangCommand(command, box, port, Convert.ToInt32(isp.PageNumericUpDown.Value), Param))
                                 End If
                             End If
                         End If
@@ -119,17 +119,17 @@ Public Class ConnectClass
                 ' enabled.
                 If box = 0 AndAlso port = 0 AndAlso data.Length > 0 Then
                     If term.BoxNum <= CInt(data.Substring(0, 1)) Then
-                        For Each ISPStateClass As ISPStateClass In term
-                            ISPStateClass.Enabled = True
+                        For Each isp As ISPStateClass In term
+                            isp.Enabled = True
                         Next
                     End If
 
                 Else
-                    For Each ISPStateClass As ISPStateClass In term
+                    For Each isp As ISPStateClass In term
                         ' Reply box and port are bit masks, so one reply can reach several units.
                         If (CInt(2 ^ (term.BoxNum - 1)) And box) <> 0 Then
-                            If (CInt(2 ^ (ISPStateClass.PortNum - 1)) And port) <> 0 Then
-                                ISPStateClass.Recieve(data, CommandClass.ISPComCheck(data))
+                            If (CInt(2 ^ (isp.PortNum - 1)) And port) <> 0 Then
+                                isp.Recieve(data, CommandClass.ISPComCheck(data))
                             End If
                         End If
                     Next
