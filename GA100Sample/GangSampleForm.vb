@@ -30,7 +30,7 @@ Partial Public Class GangSampleForm
         End Get
     End Property
 
-    Private Sub SetContorlToList()
+    Private Sub SetControlToList()
         For Index1 As Integer = 1 To TerminalMax
             Dim List As New List(Of ISPStateClass)
             For Index2 As Integer = 1 To PortMax
@@ -95,7 +95,7 @@ Partial Public Class GangSampleForm
     Private Sub GA100SampleForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Try
-            SetContorlToList()
+            SetControlToList()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
             End
@@ -316,7 +316,7 @@ Partial Public Class GangSampleForm
 
         ' This text must match the combo box item exactly. Any other item disables the user
         ' command input.
-        If CType(sender, ComboBox).SelectedItem.ToString = "User Command" Then
+        If cbox.SelectedItem.ToString = "User Command" Then
             UserCommandTextBox.Enabled = True
             CRCheckBox.Enabled = True
             LFCheckBox.Enabled = True

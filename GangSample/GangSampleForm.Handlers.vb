@@ -33,7 +33,7 @@ Partial Public Class GangSampleForm
 
     End Sub
 
-    Private Sub SetContorlToList()
+    Private Sub SetControlToList()
 
         Dim i As Integer
 
@@ -136,7 +136,7 @@ Partial Public Class GangSampleForm
         Try
             ' If building the slot list fails, the message is shown and End stops the application,
             ' so the rest of Load never runs on a partly filled list.
-            SetContorlToList()
+            SetControlToList()
 
         Catch ex As Exception
 
@@ -327,10 +327,9 @@ Partial Public Class GangSampleForm
         'in:GangCommand
 
         Dim ISPCommand As String
-        Dim List As String = e.Data
         Dim BoxID, PortID As Integer
 
-        ISPCommand = CommandClass.GetISPCommandFromGangCommand(List, BoxID, PortID)
+        ISPCommand = CommandClass.GetISPCommandFromGangCommand(e.Data, BoxID, PortID)
 
         ' Box and port IDs both 0 mean no slot matched the command. The sent text is still logged
         ' below.
